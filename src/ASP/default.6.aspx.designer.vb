@@ -1,0 +1,583 @@
+Namespace ASP
+Partial Public Class admin_featureaccess_default_aspx
+    Inherits Global.admin_featureaccess_Default
+
+    '''<summary>
+    '''__BuildControl__control129 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control129() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33081,Integer), CType(15,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''LinkButton11 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlLinkButton11() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton11 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "LinkButton11"
+
+        __ctrl.CssClass = "stLink"
+
+        __ctrl.CausesValidation = false
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+
+        __ctrl1 = Me.__BuildControl__control129
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(32989,Integer), CType(124,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control130 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control130() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33113,Integer), CType(265,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''Image16 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlImage16() As System.Web.UI.WebControls.Image
+
+        Dim __ctrl As System.Web.UI.WebControls.Image
+
+        __ctrl = New System.Web.UI.WebControls.Image
+
+        Me.Image16 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Image16"
+
+        __ctrl.ImageUrl = "~/images/black-security-admins-16.png"
+
+        __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33378,Integer), CType(112,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control131 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control131() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Security Administrators Manual</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-al"& _ 
+"ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33490,Integer), CType(190,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control132 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control132() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33772,Integer), CType(15,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''LinkButton19 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlLinkButton19() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton19 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "LinkButton19"
+
+        __ctrl.CssClass = "stLink"
+
+        __ctrl.CausesValidation = false
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+
+        __ctrl1 = Me.__BuildControl__control132
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33680,Integer), CType(124,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control133 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control133() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33804,Integer), CType(244,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''Image27 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlImage27() As System.Web.UI.WebControls.Image
+
+        Dim __ctrl As System.Web.UI.WebControls.Image
+
+        __ctrl = New System.Web.UI.WebControls.Image
+
+        Me.Image27 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Image27"
+
+        __ctrl.ImageUrl = "~/images/black-user-accounts-16.png"
+
+        __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34048,Integer), CType(110,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control134 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control134() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;User Manual</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34158,Integer), CType(150,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control135 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control135() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34400,Integer), CType(15,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''LinkButton31 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlLinkButton31() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton31 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "LinkButton31"
+
+        __ctrl.CssClass = "stLink"
+
+        __ctrl.CausesValidation = false
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+
+        __ctrl1 = Me.__BuildControl__control135
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34308,Integer), CType(124,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control136 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control136() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34432,Integer), CType(265,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''Image20 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlImage20() As System.Web.UI.WebControls.Image
+
+        Dim __ctrl As System.Web.UI.WebControls.Image
+
+        __ctrl = New System.Web.UI.WebControls.Image
+
+        Me.Image20 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Image20"
+
+        __ctrl.ImageUrl = "~/images/black-web-api-16.png"
+
+        __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34697,Integer), CType(104,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control137 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control137() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Web API Documentation</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-al"& _ 
+"ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34801,Integer), CType(181,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control138 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control138() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35074,Integer), CType(15,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''LinkButton20 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlLinkButton20() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton20 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "LinkButton20"
+
+        __ctrl.CssClass = "stLink"
+
+        __ctrl.CausesValidation = false
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+
+        __ctrl1 = Me.__BuildControl__control138
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34982,Integer), CType(124,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control139 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control139() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35106,Integer), CType(284,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''Image31 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlImage31() As System.Web.UI.WebControls.Image
+
+        Dim __ctrl As System.Web.UI.WebControls.Image
+
+        __ctrl = New System.Web.UI.WebControls.Image
+
+        Me.Image31 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "Image31"
+
+        __ctrl.ImageUrl = "~/images/black-new-16.png"
+
+        __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35390,Integer), CType(100,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control140 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control140() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Whats New</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+"")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35490,Integer), CType(148,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control141 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control141() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35730,Integer), CType(15,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''LinkButton35 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControlLinkButton35() As System.Web.UI.WebControls.LinkButton
+
+        Dim __ctrl As System.Web.UI.WebControls.LinkButton
+
+        __ctrl = New System.Web.UI.WebControls.LinkButton
+
+        Me.LinkButton35 = __ctrl
+
+        __ctrl.ApplyStyleSheetSkin(Me)
+
+        __ctrl.ID = "LinkButton35"
+
+        __ctrl.CssClass = "stLink"
+
+        __ctrl.CausesValidation = false
+
+        Dim __parser As System.Web.UI.IParserAccessor = CType(__ctrl,System.Web.UI.IParserAccessor)
+
+        Dim __ctrl1 As System.Web.UI.LiteralControl
+
+        __ctrl1 = Me.__BuildControl__control141
+
+        __parser.AddParsedSubObject(__ctrl1)
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35638,Integer), CType(124,Integer), false})
+
+        Return __ctrl
+
+    End Function
+
+    '''<summary>
+    '''__BuildControl__control142 control.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Private Function __BuildControl__control142() As System.Web.UI.LiteralControl
+
+        Dim __ctrl As System.Web.UI.LiteralControl
+
+        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35762,Integer), CType(320,Integer), true})
+
+        Return __ctrl
+
+    End Function
+
+End Class
+End Namespace
