@@ -48,7 +48,7 @@ Partial Public Class admin_featureaccess_default_aspx
         End If
     End Function
 
-    Private Sub __PageInspector_SetTraceData(ByVal parameters As Object())
+    Private Sub __PageInspector_SetTraceData(ByVal ParamArray parameters As Object())
         If __PageInspector_SetTraceDataMethod IsNot Nothing Then
             __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
         End If
