@@ -10,30 +10,6 @@ Namespace ASP
     Partial Public Class admin_featureaccess_default_aspx
         Inherits Global.admin_featureaccess_Default
 
-        Protected WithEvents ChangeAPIIPRangesButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents CreateFoldersInPasswordsHomeButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents HostsTabPermissionsButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents HostsPermissionsButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents HostsFolderPermissionsButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents HostDocumentsLinkButton As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents DisableMenusWithNoAccess As Global.System.Web.UI.WebControls.RadioButtonList
-
-        Protected WithEvents Image38 As Global.System.Web.UI.WebControls.Image
-
-        Protected WithEvents Image32 As Global.System.Web.UI.WebControls.Image
-
-        Protected WithEvents Image5 As Global.System.Web.UI.WebControls.Image
-
-        Protected WithEvents LinkButton1 As Global.System.Web.UI.WebControls.LinkButton
-
-        Protected WithEvents Image6 As Global.System.Web.UI.WebControls.Image
-
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControlChangeAPIIPRangesButton() As LinkButton
             Dim ctrl As LinkButton = New LinkButton()

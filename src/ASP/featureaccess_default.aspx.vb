@@ -7,6 +7,7 @@ Imports Telerik.Web.UI
 Namespace ASP
     Partial Public Class admin_featureaccess_default_aspx
         Inherits Global.admin_featureaccess_Default
+        Implements System.Web.SessionState.IRequiresSessionState
 
         <DebuggerNonUserCode()>
         Private Function __BuildControlClearButton() As LinkButton
