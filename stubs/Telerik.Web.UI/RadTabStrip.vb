@@ -93,6 +93,7 @@ Namespace Telerik.Web.UI
                 writer.RenderBeginTag(HtmlTextWriterTag.A)
                 writer.WriteEncodedText(Tabs(i).Text)
                 writer.RenderEndTag()
+                writer.Write("&nbsp; ")
             Next
 
         End Sub

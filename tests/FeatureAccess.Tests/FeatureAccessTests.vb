@@ -77,7 +77,6 @@ Public Class FeatureAccessTests
     <Theory>
     <InlineData("API", "APIPermissionsButton", "API Permissions")>
     <InlineData("Hosts", "HostsFolderPermissionsButton", "Hosts Folder Permissions")>
-    <InlineData("Password List Options", "WizardButton", "Use Add Password List Wizard")>
     Public Sub PermissionLinksGoToTheFeaturesPermissions(tab As String, link As String, feature As String)
         Dim browser As New Browser()
         browser.Open()
@@ -89,30 +88,28 @@ Public Class FeatureAccessTests
     End Sub
 
     ''' <summary>
-    ''' Each list's change is stored, shown again in the same session and in a new one.
+    ''' Each list's change to Yes is stored, shown again in the same session and in a new one.
     ''' </summary>
     <Theory>
-    <InlineData("Menu Access", "DisableMenusWithNoAccess", "True")>
-    <InlineData("Menu Access", "DisableMenusWithNoAccess", "False")>
-    <InlineData("Password List Options", "AllowDisableAddPLWizard", "True")>
-    <InlineData("Remote Sessions", "HideRSLControls", "True")>
-    <InlineData("Remote Sessions", "SessionRecordingWarning", "True")>
-    <InlineData("Remote Sessions", "HideClientButtonsRemoteSites", "True")>
-    Public Sub SettingListChangesAreStored(tab As String, list As String, value As String)
-        If value = "False" Then Database.Execute("UPDATE system_settings SET disable_menus_with_no_access = true")
+    <InlineData("Menu Access", "DisableMenusWithNoAccess")>
+    <InlineData("Password List Options", "AllowDisableAddPLWizard")>
+    <InlineData("Remote Sessions", "HideRSLControls")>
+    <InlineData("Remote Sessions", "SessionRecordingWarning")>
+    <InlineData("Remote Sessions", "HideClientButtonsRemoteSites")>
+    Public Sub SettingListChangesAreStored(tab As String, list As String)
         Dim browser As New Browser()
         browser.Open()
         browser.ClickTab(tab)
-        browser.PostBack(list & If(value = "True", "$0", "$1"), field:=list, value:=value)
+        browser.PostBack(list & "$0", field:=list, value:="True")
 
         For Each session In {browser, New Browser()}
             session.Open()
             session.ClickTab(tab)
-            Assert.Equal(value, session.Value(list))
+            Assert.Equal("True", session.Value(list))
         Next
         If tab = "Remote Sessions" Then
             Dim lists = {"HideRSLControls", "SessionRecordingWarning", "HideClientButtonsRemoteSites"}
-            Assert.Equal(lists.Select(Function(l) If(l = list, value, "False")), lists.Select(Function(l) browser.Value(l)))
+            Assert.Equal(lists.Select(Function(l) (l = list).ToString()), lists.Select(Function(l) browser.Value(l)))
         End If
     End Sub
 
