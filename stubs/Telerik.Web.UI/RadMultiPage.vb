@@ -30,8 +30,7 @@ Namespace Telerik.Web.UI
         End Function
 
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
-            Dim views = PageViews
-            If SelectedIndex >= 0 AndAlso SelectedIndex < views.Count Then views(SelectedIndex).RenderControl(writer)
+            PageViews(SelectedIndex).RenderControl(writer)
         End Sub
 
     End Class

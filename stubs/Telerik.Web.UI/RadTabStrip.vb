@@ -20,7 +20,7 @@ Namespace Telerik.Web.UI
 
         Public Property Selected As Boolean
             Get
-                Return Owner IsNot Nothing AndAlso Owner.SelectedIndex = Owner.Tabs.IndexOf(Me)
+                Return Owner.SelectedIndex = Owner.Tabs.IndexOf(Me)
             End Get
             Set(value As Boolean)
                 If value Then Owner.SelectedIndex = Owner.Tabs.IndexOf(Me)
@@ -80,8 +80,7 @@ Namespace Telerik.Web.UI
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent
 
             SelectedIndex = CInt(eventArgument)
-            Dim multiPage = TryCast(NamingContainer.FindControl(MultiPageID), RadMultiPage)
-            If multiPage IsNot Nothing Then multiPage.SelectedIndex = SelectedIndex
+            DirectCast(NamingContainer.FindControl(MultiPageID), RadMultiPage).SelectedIndex = SelectedIndex
 
         End Sub
 
