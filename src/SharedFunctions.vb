@@ -13,7 +13,7 @@ Namespace Passwordstate
     ''' </summary>
     Public Module SharedFunctions
 
-        ' The product's own key for unlock codes. Unlock codes come from the maker only.
+        ' This project's own key and IV for unlock codes.
         Private ReadOnly bytRegKey As Byte() = {&H3A, &H4A, &HD9, &HD3, &H33, &HCC, &H66, &H7, &H77, &HB6, &H44, &HF5, &H9, &HAA, &HA4, &H97, &H12, &HF2, &H4D, &H14, &H41, &H52, &HA1, &H59, &H2E, &H7A, &H3C, &H2C, &HC4, &H4E, &H5C, &HB7}
         Private ReadOnly bytRegIV As Byte() = {&HC8, &H17, &HBB, &H19, &H8, &HD5, &H8B, &H74, &H5E, &H68, &HE4, &HCA, &H8D, &H12, &H9, &H9B}
 
@@ -175,7 +175,7 @@ Namespace Passwordstate
         End Function
 
         ''' <summary>
-        ''' Bytes that don't decrypt give "".
+        ''' Bytes that don't decrypt give the error's message, which matches no request GUID.
         ''' </summary>
         Private Function Decrypt(algorithm As SymmetricAlgorithm, bytEncrypted As Byte()) As String
 
@@ -184,7 +184,7 @@ Namespace Passwordstate
                     Return Encoding.UTF8.GetString(decryptor.TransformFinalBlock(bytEncrypted, 0, bytEncrypted.Length))
                 End Using
             Catch ex As CryptographicException
-                Return ""
+                Return ex.Message
             End Try
 
         End Function

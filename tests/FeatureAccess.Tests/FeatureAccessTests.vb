@@ -149,7 +149,7 @@ Public Class FeatureAccessTests
 
     ''' <summary>
     ''' In either FIPS mode, an empty code is asked for and a wrong one is refused with nothing
-    ''' stored; FIPS mode shows its warning.
+    ''' stored, with a request code pending and without; FIPS mode shows its warning.
     ''' </summary>
     <Theory>
     <InlineData(False)>
@@ -160,16 +160,20 @@ Public Class FeatureAccessTests
         browser.Open()
         browser.ClickTab("Restricted Features")
         Assert.Equal(fipsMode, browser.Has("FIPSAlert"))
-        browser.PostBack("RequestCodeButton1")
-        Dim code = browser.Value("Code1")
 
         browser.PostBack("UnlockButton", field:="UnlockCode", value:="")
         Assert.Contains("window.alert(""Please enter the Unlock Code before clicking this button"");", browser.Html)
 
-        browser.PostBack("UnlockButton", field:="UnlockCode", value:=Convert.ToBase64String(New Byte(31) {}))
-        Assert.Contains("window.alert(""Unlock Code is Invalid"");", browser.Html)
-        Assert.Equal(code, CStr(Database.Execute("SELECT request_guid FROM restricted_features WHERE field_name = $1", "ConvertPrivateList")))
-        Assert.Equal(0L, Database.Execute("SELECT count(*) FROM restricted_features WHERE field_value"))
+        ' A wrong code is refused whether or not a request code is pending.
+        For Each pending In {False, True}
+            If pending Then browser.PostBack("RequestCodeButton1")
+            Dim code = browser.Value("Code1")
+            browser.PostBack("UnlockButton", field:="UnlockCode", value:=Convert.ToBase64String(New Byte(31) {}))
+            Assert.Contains("window.alert(""Unlock Code is Invalid"");", browser.Html)
+            Assert.DoesNotContain("Successfully Changed", browser.Html)
+            Assert.Equal(code, CStr(Database.Execute("SELECT coalesce(string_agg(request_guid, ''), '') FROM restricted_features")))
+            Assert.Equal(0L, Database.Execute("SELECT count(*) FROM restricted_features WHERE field_value"))
+        Next
     End Sub
 
 End Class
