@@ -18,10 +18,7 @@ Namespace Telerik.Web.UI
 
         Public Property Text As String
 
-        Public Property Selected As Boolean
-            Get
-                Return Owner.SelectedIndex = Owner.Tabs.IndexOf(Me)
-            End Get
+        Public WriteOnly Property Selected As Boolean
             Set(value As Boolean)
                 If value Then Owner.SelectedIndex = Owner.Tabs.IndexOf(Me)
             End Set
