@@ -155,8 +155,8 @@ Partial Class admin_featureaccess_Default
 
             If Request.QueryString("SelectedTab") = "Matching Password Record Permissions" Then
 
-                RadTabStrip1.FindTabByText("Hosts").Selected = True
-                RadMultiPage1.FindPageViewByID("HostsPage").Selected = True
+                RadTabStrip1.FindTabByText("Remote Sessions").Selected = True
+                RadMultiPage1.FindPageViewByID("RemoteSessionsPage").Selected = True
 
                 Session("RSLMatchingPasswords") = QueryFeaturesAccess("Matching Password Record Permissions", CStr(Session("UserID")))
 

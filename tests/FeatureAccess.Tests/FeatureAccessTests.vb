@@ -50,6 +50,7 @@ Public Class FeatureAccessTests
     <InlineData("Create Folders in Passwords Home", "CreateFoldersInPasswordsHomeButton")>
     <InlineData("Hosts Folder Permissions", "HostsFolderPermissionsButton")>
     <InlineData("Client Based Remote Session Launcher", "HideRSLControls")>
+    <InlineData("Matching Password Record Permissions", "MatchingPasswordPermissions")>
     <InlineData("Menu Access", "DisableMenusWithNoAccess")>
     Public Sub SelectedTabOpensItsTab(selectedTab As String, controlOnTab As String)
         Dim browser As New Browser()
