@@ -15,7 +15,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33081,Integer), CType(15,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33081, 15, true})
 
         Return __ctrl
 
@@ -52,7 +52,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(32989,Integer), CType(124,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 32989, 124, false})
 
         Return __ctrl
 
@@ -72,7 +72,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33113,Integer), CType(265,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33113, 265, true})
 
         Return __ctrl
 
@@ -101,7 +101,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33378,Integer), CType(112,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33378, 112, false})
 
         Return __ctrl
 
@@ -122,7 +122,7 @@ Partial Public Class admin_featureaccess_default_aspx
 "ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33490,Integer), CType(190,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33490, 190, true})
 
         Return __ctrl
 
@@ -141,7 +141,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33772,Integer), CType(15,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33772, 15, true})
 
         Return __ctrl
 
@@ -178,7 +178,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33680,Integer), CType(124,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33680, 124, false})
 
         Return __ctrl
 
@@ -198,7 +198,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(33804,Integer), CType(244,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33804, 244, true})
 
         Return __ctrl
 
@@ -227,7 +227,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34048,Integer), CType(110,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34048, 110, false})
 
         Return __ctrl
 
@@ -247,7 +247,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("&nbsp;User Manual</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34158,Integer), CType(150,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34158, 150, true})
 
         Return __ctrl
 
@@ -266,7 +266,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34400,Integer), CType(15,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34400, 15, true})
 
         Return __ctrl
 
@@ -303,7 +303,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34308,Integer), CType(124,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34308, 124, false})
 
         Return __ctrl
 
@@ -323,7 +323,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34432,Integer), CType(265,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34432, 265, true})
 
         Return __ctrl
 
@@ -352,7 +352,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34697,Integer), CType(104,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34697, 104, false})
 
         Return __ctrl
 
@@ -373,7 +373,7 @@ Partial Public Class admin_featureaccess_default_aspx
 "ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34801,Integer), CType(181,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34801, 181, true})
 
         Return __ctrl
 
@@ -392,7 +392,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35074,Integer), CType(15,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35074, 15, true})
 
         Return __ctrl
 
@@ -429,7 +429,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(34982,Integer), CType(124,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34982, 124, false})
 
         Return __ctrl
 
@@ -449,7 +449,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35106,Integer), CType(284,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35106, 284, true})
 
         Return __ctrl
 
@@ -478,7 +478,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl.ImageAlign = System.Web.UI.WebControls.ImageAlign.Baseline
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35390,Integer), CType(100,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35390, 100, false})
 
         Return __ctrl
 
@@ -498,7 +498,7 @@ Partial Public Class admin_featureaccess_default_aspx
         __ctrl = New System.Web.UI.LiteralControl("&nbsp;Whats New</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
 "")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35490,Integer), CType(148,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35490, 148, true})
 
         Return __ctrl
 
@@ -517,7 +517,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("Set Permissions")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35730,Integer), CType(15,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35730, 15, true})
 
         Return __ctrl
 
@@ -554,7 +554,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35638,Integer), CType(124,Integer), false})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35638, 124, false})
 
         Return __ctrl
 
@@ -573,7 +573,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
 
-        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, CType(35762,Integer), CType(320,Integer), true})
+        Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35762, 320, true})
 
         Return __ctrl
 

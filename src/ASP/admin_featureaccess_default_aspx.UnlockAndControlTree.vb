@@ -87,8 +87,8 @@ Namespace ASP
         Private Function __BuildControlRadPageView1() As RadPageView
             Dim __ctrl As RadPageView = New RadPageView()
             Me.RadPageView1 = __ctrl
-            CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-            CType(__ctrl, Control).ID = "RadPageView1"
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "RadPageView1"
             Dim __literal As LiteralControl = Me.__BuildControl__control177()
             Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
             ' Each literal holds raw markup that opens or closes the fieldsets and div around the
@@ -150,13 +150,13 @@ Namespace ASP
         Private Function __BuildControlRadMultiPage1() As RadMultiPage
             Dim __ctrl As RadMultiPage = New RadMultiPage()
             Me.RadMultiPage1 = __ctrl
-            CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-            CType(__ctrl, Control).ID = "RadMultiPage1"
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "RadMultiPage1"
             ' The first page view is shown first. The restricted-features view, RadPageView1, is
             ' the last child added below.
             __ctrl.SelectedIndex = 0
-            CType(__ctrl, RadWebControl).Width = New Unit(993.0R, UnitType.Pixel)
-            CType(__ctrl, RadWebControl).CssClass = "multiPage"
+            __ctrl.Width = New Unit(993.0R, UnitType.Pixel)
+            __ctrl.CssClass = "multiPage"
             Dim __literal As LiteralControl = Me.__BuildControl__control23()
             Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
             __parser.AddParsedSubObject(__literal)
@@ -193,13 +193,13 @@ Namespace ASP
         Private Function __BuildControlMainPanel() As RadAjaxPanel
             Dim __ctrl As RadAjaxPanel = New RadAjaxPanel()
             Me.MainPanel = __ctrl
-            CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-            CType(__ctrl, Control).ID = "MainPanel"
+            __ctrl.ApplyStyleSheetSkin(Me)
+            __ctrl.ID = "MainPanel"
             ' The panel fills its container. Postbacks from controls inside it, including the
             ' Clear and Unlock buttons, are sent as AJAX callbacks that refresh only this panel.
-            CType(__ctrl, WebControl).Width = New Unit(100.0R, UnitType.Percentage)
-            CType(__ctrl, WebControl).Height = New Unit(100.0R, UnitType.Percentage)
-            CType(__ctrl, WebControl).CssClass = "mainPanel"
+            __ctrl.Width = New Unit(100.0R, UnitType.Percentage)
+            __ctrl.Height = New Unit(100.0R, UnitType.Percentage)
+            __ctrl.CssClass = "mainPanel"
             Dim __literal As LiteralControl = Me.__BuildControl__control11()
             Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
             __parser.AddParsedSubObject(__literal)
