@@ -169,7 +169,7 @@ Partial Class admin_featureaccess_Default
 
             End If
 
-            ' display a warning about the syste running in FIPS mode
+            ' display a warning about the system running in FIPS mode
             If Session("FIPSMode") = True Then
 
                 FIPSAlert.Visible = True
@@ -206,7 +206,6 @@ Partial Class admin_featureaccess_Default
 
         Dim dr As DataRow
         Dim dt As New DataTable
-        Dim strFeatureGUID As String = ""
         Dim blRequestCodeMode As Boolean = False
 
         dt = QueryRestrictedFeatures()
@@ -591,11 +590,7 @@ Partial Class admin_featureaccess_Default
 
     End Sub
 
-    ''' <summary>
-    ''' The handler name differs from the control name. The Handles clause is what binds it to
-    ''' HostsFolderPermissionsButton.
-    ''' </summary>
-    Private Sub HostsFolderbPermissionsButton_Click(sender As Object, e As EventArgs) Handles HostsFolderPermissionsButton.Click
+    Private Sub HostsFolderPermissionsButton_Click(sender As Object, e As EventArgs) Handles HostsFolderPermissionsButton.Click
 
         Response.Redirect("/admin/featureaccess/featurepermissions.aspx?feature=Hosts Folder Permissions")
 
@@ -819,7 +814,7 @@ Partial Class admin_featureaccess_Default
         Dim strScript As String = "displayPopupMessage('Restricted Feature Setting Successfully Changed.');"
         ' The script is registered under a fixed key, so registering again under the same key and
         ' type in one request adds no second script.
-        ScriptManager.RegisterStartupScript(Me, Me.GetType, "runJavaScript", strScript.ToString, True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType, "runJavaScript", strScript, True)
 
     End Sub
 
