@@ -69,7 +69,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("" & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33113, 265, true})
@@ -118,8 +118,8 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Security Administrators Manual</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-al"& _ 
-"ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Security Administrators Manual</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-al"& _ 
+"ign: center;"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33490, 190, true})
@@ -195,7 +195,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("" & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 33804, 244, true})
@@ -244,7 +244,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("&nbsp;User Manual</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;User Manual</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34158, 150, true})
@@ -320,7 +320,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("" & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td class=""alternateRow"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34432, 265, true})
@@ -369,8 +369,8 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Web API Documentation</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td class=""alternateRow"" style=""text-al"& _ 
-"ign: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Web API Documentation</td>" & vbCrLf & "                                            <td class=""alternateRow"" style=""text-al"& _ 
+"ign: center;"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34801, 181, true})
@@ -446,7 +446,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("" & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>                                        " & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <td>" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35106, 284, true})
@@ -495,7 +495,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Whats New</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <td style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                "& _ 
+        __ctrl = New System.Web.UI.LiteralControl("&nbsp;Whats New</td>" & vbCrLf & "                                            <td style=""text-align: center;"">" & vbCrLf & "                                                "& _ 
 "")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35490, 148, true})
@@ -571,7 +571,7 @@ Partial Public Class admin_featureaccess_default_aspx
 
         Dim __ctrl As System.Web.UI.LiteralControl
 
-        __ctrl = New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                        </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                ")
+        __ctrl = New System.Web.UI.LiteralControl("" & vbCrLf & "                                            </td>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </table>" & vbCrLf & "                                </td>" & vbCrLf & "                            </tr>" & vbCrLf & "                        </table>" & vbCrLf & "                    " & vbCrLf & "                    </div>" & vbCrLf & "                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35762, 320, true})
 

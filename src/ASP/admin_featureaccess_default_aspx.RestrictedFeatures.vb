@@ -14,20 +14,19 @@ Partial Public Class admin_featureaccess_default_aspx
         ' Opens by closing an li and a ul that this literal doesn't open, then ends that fieldset
         ' and starts the Restricted Features one. It stops inside an open table cell: the next
         ' control renders into that cell, and the following literal closes it. Moving or dropping
-        ' a control between these literals leaves the table markup unbalanced. Each ChrW(13) &
-        ' ChrW(10) is a CR LF line break in the sent HTML, whitespace only.
-        __ctrl = New System.Web.UI.LiteralControl("</li>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                    <li>Once Northgate Software provides you the Unlock Code, enter it at the bottom of the screen and click the 'Unlock' button</li>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                </ul>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                       </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                        <fieldset style=""height: 100%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                            <legend class=""title"">Restricted Features</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <strong>Allow Security Administrators to convert Private Password Lists to Shared:</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        ' a control between these literals leaves the table markup unbalanced.
+        __ctrl = New System.Web.UI.LiteralControl("</li>" & vbCrLf & _
+"                                    <li>Once Northgate Software provides you the Unlock Code, enter it at the bottom of the screen and click the 'Unlock' button</li>" & vbCrLf & _
+"                                </ul>" & vbCrLf & _
+"                       </fieldset>" & vbCrLf & _
+vbCrLf & _
+"                        <fieldset style=""height: 100%;"">" & vbCrLf & _
+"                            <legend class=""title"">Restricted Features</legend>" & vbCrLf & _
+"                             " & vbCrLf & _
+"                             <strong>Allow Security Administrators to convert Private Password Lists to Shared:</strong><br />" & vbCrLf & _
+"                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+"                                 <tr>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 48084, 771, True})
         Return __ctrl
@@ -106,10 +105,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         ' Closes the cell that holds the Yes/No list and adds a 10-pixel spacer cell holding a
         ' non-breaking space, so the cell isn't empty. Then it opens the cell for the request code
         ' button and ends inside it.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                          ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49196, 261, True})
         Return __ctrl
@@ -144,10 +143,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Same cell split as the one before the button, used here between the button and the
         ' unlock code box. The two literals differ only in trailing whitespace.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49602, 260, True})
         Return __ctrl
@@ -182,17 +181,17 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Ends the first feature's table and adds spacing. It then writes the second feature's
         ' heading and opens its table, again stopping inside an open cell for the next control.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             </table>                               " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <strong>Allow Security Administrators to export shared passwords from within the Administration area:</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                 </tr>" & vbCrLf & _
+"                             </table>                               " & vbCrLf & _
+vbCrLf & _
+"                             <br /><br />" & vbCrLf & _
+vbCrLf & _
+"                             <strong>Allow Security Administrators to export shared passwords from within the Administration area:</strong><br />" & vbCrLf & _
+"                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+"                                 <tr>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 49945, 578, True})
         Return __ctrl
@@ -260,10 +259,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control189() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                          ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 50864, 261, True})
         Return __ctrl
@@ -293,10 +292,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control190() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51270, 260, True})
         Return __ctrl
@@ -326,17 +325,17 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Ends the second feature's table and opens the third's, stopping inside an open cell for
         ' the Feature3 list.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                            <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                            <strong>Allow Security Administrators to see and print the Emergency Access login password:</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                 </tr>" & vbCrLf & _
+"                             </table>" & vbCrLf & _
+vbCrLf & _
+"                            <br /><br />" & vbCrLf & _
+vbCrLf & _
+"                            <strong>Allow Security Administrators to see and print the Emergency Access login password:</strong><br />" & vbCrLf & _
+"                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+"                                 <tr>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 51613, 535, True})
         Return __ctrl
@@ -401,10 +400,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control195() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                          ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52489, 261, True})
         Return __ctrl
@@ -433,10 +432,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control196() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 52895, 260, True})
         Return __ctrl
@@ -465,17 +464,17 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Ends the third feature's table and opens the fourth's, stopping inside an open cell.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <strong>Allow the Emergency Access login to make changes in the Security Administrators menu:</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                 </tr>" & vbCrLf & _
+"                             </table>" & vbCrLf & _
+vbCrLf & _
+"                             <br /><br />" & vbCrLf & _
+vbCrLf & _
+"                             <strong>Allow the Emergency Access login to make changes in the Security Administrators menu:</strong><br />" & vbCrLf & _
+"                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+"                                 <tr>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 53238, 539, True})
         Return __ctrl
@@ -540,10 +539,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control201() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                          ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54118, 261, True})
         Return __ctrl
@@ -572,10 +571,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control202() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54524, 260, True})
         Return __ctrl
@@ -605,17 +604,17 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Ends the fourth feature's table and opens the fifth's, stopping inside an open cell. The
         ' extra whitespace line is layout only.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <strong>Allow the use of Multiple Open Tabs in your browser when using Passwordstate (Excludes Permalinks):</strong><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                 </tr>" & vbCrLf & _
+"                             </table>" & vbCrLf & _
+"                             " & vbCrLf & _
+"                             <br /><br />" & vbCrLf & _
+vbCrLf & _
+"                             <strong>Allow the use of Multiple Open Tabs in your browser when using Passwordstate (Excludes Permalinks):</strong><br />" & vbCrLf & _
+"                             <table style=""padding: 0px; border: 0px;"">" & vbCrLf & _
+"                                 <tr>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 54867, 582, True})
         Return __ctrl
@@ -680,10 +679,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control207() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                          ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 55790, 261, True})
         Return __ctrl
@@ -712,10 +711,10 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
     Private Function __BuildControl__control208() As System.Web.UI.LiteralControl
 
         Dim __ctrl As System.Web.UI.LiteralControl
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     <td style=""vertical-align: middle;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle; width: 10px"">&nbsp;</td>" & vbCrLf & _
+"                                     <td style=""vertical-align: middle;"">" & vbCrLf & _
 "                                         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56196, 260, True})
         Return __ctrl
@@ -745,13 +744,13 @@ Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & 
         Dim __ctrl As System.Web.UI.LiteralControl
         ' Closes the fifth feature's table. The prompt ends with two non-breaking spaces and no
         ' closing tag, so whatever renders next sits on the same line, spaced from the text.
-        __ctrl = New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                     </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                                 </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                             <br /><br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
-"                            If needed, you can clear any Request Codes above by clicking the following button:&nbsp;&nbsp;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _
+        __ctrl = New System.Web.UI.LiteralControl(vbCrLf & _
+"                                     </td>" & vbCrLf & _
+"                                 </tr>" & vbCrLf & _
+"                             </table>" & vbCrLf & _
+vbCrLf & _
+"                             <br /><br />" & vbCrLf & _
+"                            If needed, you can clear any Request Codes above by clicking the following button:&nbsp;&nbsp;" & vbCrLf & _
 "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 56539, 322, True})
         Return __ctrl

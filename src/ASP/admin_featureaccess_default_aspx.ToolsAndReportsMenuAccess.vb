@@ -16,8 +16,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control77() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Account Discovery</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td class=""alternateRo" & _
-            "w"" style=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Account Discovery</td>" + vbCrLf + "                                            <td class=""alternateRo" & _
+            "w"" style=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 20544, 177, true})
         Return ctrl
@@ -77,8 +77,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control79() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                        <tr>" + vbCrLf + "                                            <td>" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 20845, 244, true})
         Return ctrl
@@ -118,8 +118,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control80() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Password Generator</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td style=""te" & _
-            "xt-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Password Generator</td>" + vbCrLf + "                                            <td style=""te" & _
+            "xt-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 21204, 157, true})
         Return ctrl
@@ -179,8 +179,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control82() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                        <tr>" + vbCrLf + "                                            <td>" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 21485, 244, true})
         Return ctrl
@@ -220,8 +220,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control83() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Password Resets In Progress</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <t" & _
-            "d style=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Password Resets In Progress</td>" + vbCrLf + "                                            <t" & _
+            "d style=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 21833, 166, true})
         Return ctrl
@@ -281,8 +281,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control85() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                        <tr>" + vbCrLf + "                                            <td>" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 22123, 244, true})
         Return ctrl
@@ -322,8 +322,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control86() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Self Destruct Message</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td s" & _
-            "tyle=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Self Destruct Message</td>" + vbCrLf + "                                            <td s" & _
+            "tyle=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 22477, 160, true})
         Return ctrl
@@ -383,9 +383,9 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control88() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                    </table>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                               " & _
-            "     <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                 " & _
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                    </table>" + vbCrLf + vbCrLf + "                               " & _
+            "     <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" + vbCrLf + "                                        <tr>" + vbCrLf + "                                 " & _
             "           <td style=""width: 350px;""><div class=""title"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 22761, 387, true})
@@ -426,7 +426,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control89() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Reports Menu</div></td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                           " & _
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Reports Menu</div></td>" + vbCrLf + "                                           " & _
             " <td style=""width: 125px; padding-top: 7px;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23254, 119, true})
@@ -487,10 +487,10 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control91() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        </tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                    </table>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                     " & _
-            "               <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "        " & _
-            "                                    <td style=""width: 330px;"">Menu</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td style=""width: 125px;""></td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "               " & _
-            "                         </tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                           <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("</td>" + vbCrLf + "                                        </tr>" + vbCrLf + "                                    </table>" + vbCrLf + "                     " & _
+            "               <table cellpadding=""0"" cellspacing=""0"" class=""mystyle"">" + vbCrLf + "                                        <tr>" + vbCrLf + "        " & _
+            "                                    <td style=""width: 330px;"">Menu</td>" + vbCrLf + "                                            <td style=""width: 125px;""></td>" + vbCrLf + "               " & _
+            "                         </tr>" + vbCrLf + "                                           <tr>" + vbCrLf + "                                            <td>" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 23497, 591, true})
         Return ctrl
@@ -530,8 +530,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control92() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Auditing</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td styl" & _
-            "e=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Auditing</td>" + vbCrLf + "                                            <td styl" & _
+            "e=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24193, 147, true})
         Return ctrl
@@ -591,9 +591,9 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control94() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td class=""alternateRow""" & _
-            ">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                        <tr>" + vbCrLf + "                                            <td class=""alternateRow""" & _
+            ">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24464, 265, true})
         Return ctrl
@@ -633,8 +633,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control95() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Auditing Graphs</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        " & _
-            "    <td class=""alternateRow"" style=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Auditing Graphs</td>" + vbCrLf + "                                        " & _
+            "    <td class=""alternateRow"" style=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 24835, 175, true})
         Return ctrl
@@ -694,8 +694,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control97() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            <td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                        <tr>" + vbCrLf + "                                            <td>" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25134, 244, true})
         Return ctrl
@@ -735,8 +735,8 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control98() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Scheduled Reports</td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                           " & _
-            " <td style=""text-align: center;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                                ")
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Scheduled Reports</td>" + vbCrLf + "                                           " & _
+            " <td style=""text-align: center;"">" + vbCrLf + "                                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25482, 156, true})
         Return ctrl
@@ -796,9 +796,9 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control100() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                            </td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <" & _
-            "/tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                    </table>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                               " & _
-            "     <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                        <tr>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                 " & _
+        ctrl = New System.Web.UI.LiteralControl("" + vbCrLf + "                                            </td>" + vbCrLf + "                                        <" & _
+            "/tr>" + vbCrLf + "                                    </table>" + vbCrLf + vbCrLf + "                               " & _
+            "     <table cellpadding=""0"" cellspacing=""0"" style=""padding-top: 10px;"">" + vbCrLf + "                                        <tr>" + vbCrLf + "                                 " & _
             "           <td style=""width: 350px;""><div class=""title"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 25762, 387, true})
@@ -839,7 +839,7 @@ Partial Public Class admin_featureaccess_default_aspx
     Private Function __BuildControl__control101() As System.Web.UI.LiteralControl
         Dim ctrl As System.Web.UI.LiteralControl
 
-        ctrl = New System.Web.UI.LiteralControl("&nbsp;Preferences Menu</div></td>" + Global.Microsoft.VisualBasic.ChrW(13) + Global.Microsoft.VisualBasic.ChrW(10) + "                                           " & _
+        ctrl = New System.Web.UI.LiteralControl("&nbsp;Preferences Menu</div></td>" + vbCrLf + "                                           " & _
             " <td style=""width: 125px; padding-top: 7px;"">")
 
         Me.__PageInspector_SetTraceData(New Object() {ctrl, Nothing, 26257, 123, true})
